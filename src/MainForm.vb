@@ -460,7 +460,7 @@ Public Class MainForm
         Say("Operation Complete.")
 
         If chkOpen.Checked = True Then
-            Process.Start(WRITE_PATH)
+            OpenURL(WRITE_PATH)
         End If
 
 

@@ -33,10 +33,10 @@ Partial Module basNames
         "holmes>mills>fisher>ellis>barker>bennett>"
 
     Private Const IRISH_SURNAMES As String = _
-        "murphy>kelly>sullivan>walsh>byrne>ryan>o'connor>o'neill>o'reilly>doyle>mccarthy>" & _
+        "murphy>kelly>sullivan>walsh>byrne>ryan>mcmahon>healy>kearney>doyle>mccarthy>" & _
         "gallagher>doherty>kennedy>lynch>murray>quinn>moore>mcloughlin>carroll>connolly>daly>" & _
-        "o'connell>collins>donnelly>brennan>burke>duffy>farrell>fitzgerald>flanagan>keane>" & _
-        "kavanagh>maguire>mcdonagh>mcgrath>mcnamara>nolan>power>o'regan>o'shea>sheehan>" & _
+        "kelleher>collins>donnelly>brennan>burke>duffy>farrell>fitzgerald>flanagan>keane>" & _
+        "kavanagh>maguire>mcdonagh>mcgrath>mcnamara>nolan>power>mulligan>costello>sheehan>" & _
         "sweeney>tobin>whelan>brady>boyle>cullen>dunne>foley>hayes>hogan>"
 
     Private Const SCOTTISH_SURNAMES As String = _
@@ -57,7 +57,7 @@ Partial Module basNames
         "rossi>russo>ferrari>esposito>bianchi>romano>colombo>ricci>marino>greco>bruno>gallo>" & _
         "conti>de luca>mancini>costa>giordano>rizzo>lombardi>moretti>barbieri>fontana>" & _
         "santoro>mariani>rinaldi>caruso>ferrara>galli>martini>leone>longo>gentile>martinelli>" & _
-        "vitale>lombardo>serra>coppola>de santis>d'amico>marchetti>parisi>villa>conte>" & _
+        "vitale>lombardo>serra>coppola>de santis>amato>marchetti>parisi>villa>conte>" & _
         "ferraro>ferri>fabbri>bianco>marini>grasso>valentini>messina>sala>"
 
     Private Const SPANISH_SURNAMES As String = _
