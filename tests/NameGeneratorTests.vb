@@ -8,9 +8,7 @@ Public Class NameGeneratorTests
         Assert.Equal(DEMO_LINE, output(0))
         Assert.Equal(4, output.Length)
         For Each line In output.Skip(1)
-            Dim first = line.Split(" "c)(0)
-            Assert.Contains(LCase(first), nFemale)
-            Assert.True(IsSurname(line.Substring(first.Length + 1)), line)
+            AssertFullName(line, nFemale)
         Next
     End Sub
 
@@ -30,7 +28,6 @@ Public Class NameGeneratorTests
         Assert.Equal(DEMO_LINE, output(0))
         Assert.Equal(count + 1, output.Length)
         For Each line In output.Skip(1)
-            Dim first = line.Split(" "c)(0)
             Select Case kind
                 Case "femalefirst"
                     Assert.Contains(LCase(line), nFemale)
@@ -39,10 +36,18 @@ Public Class NameGeneratorTests
                 Case "surname"
                     Assert.True(IsSurname(line), line)
                 Case Else
-                    Assert.Contains(LCase(first), If(kind = "male", nMale, nMale.Concat(nFemale)))
-                    Assert.True(IsSurname(line.Substring(first.Length + 1)), line)
+                    AssertFullName(line, If(kind = "male", nMale, nMale.Concat(nFemale)))
             End Select
         Next
+    End Sub
+
+    ''' <summary>
+    ''' A "First Last" line: the first name from firstNames, the rest a surname.
+    ''' </summary>
+    Private Shared Sub AssertFullName(ByVal line As String, ByVal firstNames As IEnumerable(Of String))
+        Dim first = line.Split(" "c)(0)
+        Assert.Contains(LCase(first), firstNames)
+        Assert.True(IsSurname(line.Substring(first.Length + 1)), line)
     End Sub
 
     <Fact>
