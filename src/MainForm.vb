@@ -179,6 +179,7 @@ Public Class MainForm
         Do While FILE_READER.Peek <> -1
             ss = ss + FILE_READER.ReadLine + ">"
         Loop
+        FILE_READER.Close()
 
         SaveTextToFile(ss, Application.StartupPath + "\" + Filename_Only(FILE_NAME), "", False, False)
 
@@ -451,7 +452,8 @@ Public Class MainForm
                 Say(CNTR & " / " & AMOUNT)
             End If
 
-            SaveTextToFile(_LINE + vbCrLf, WRITE_PATH, "", True, False)
+            ' A failed write shows its message and stops the export before it is reported complete.
+            If SaveTextToFile(_LINE + vbCrLf, WRITE_PATH, "", True, True) = False Then Exit Sub
 
 
         Next
