@@ -63,7 +63,7 @@ Public Class MainForm
         OPEN_ORDERING_URL()
     End Sub
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles ORDERBUTTON.Click
+    Private Sub ORDERBUTTON_Click(sender As Object, e As EventArgs) Handles ORDERBUTTON.Click
         OPEN_ORDERING_URL()
     End Sub
 
@@ -155,7 +155,7 @@ Public Class MainForm
 
     End Sub
 
-    Private Sub Button1_Click_1(sender As Object, e As EventArgs) Handles Button1.Click
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         On Error Resume Next
 
         'Advanced Options
