@@ -104,7 +104,7 @@ Public Class MainForm
 
         lblTITLE.Text = APP_NAME
         lblShortDesc.Text = APP_SHORT_DESC
-        ICO.Left = 10 : ICO.Top = 3
+        ICO.Left = BORDER : ICO.Top = 3
 
         lblTITLE.Left = ICO.Right + 7
         lblShortDesc.Left = lblTITLE.Left + 1
