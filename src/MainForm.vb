@@ -120,12 +120,12 @@ Public Class MainForm
         On Error Resume Next
         RESULTS.Items.Insert(0, TimeOfDay.ToLongTimeString + " - " + s)
 
-        Dim q As Integer = 1000
+        Dim MAX_RESULTS As Integer = 1000
 
-        ' Newest entries are inserted at the top, so index q is the oldest. With one insert per
-        ' call, the list stays at 1000 entries.
-        If RESULTS.Items.Count > q Then
-            RESULTS.Items.RemoveAt(q)
+        ' Newest entries are inserted at the top, so index MAX_RESULTS is the oldest. With one
+        ' insert per call, the list stays at 1000 entries.
+        If RESULTS.Items.Count > MAX_RESULTS Then
+            RESULTS.Items.RemoveAt(MAX_RESULTS)
         End If
         ' DoEvents lets the list repaint during long exports. Other clicks can also run while the
         ' loop is still going.
