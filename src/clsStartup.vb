@@ -3,8 +3,8 @@ Public Module clsStartup
 Public Sub Main()
     Dim lngNamesToGen As Integer
     Dim strTemp As String
-    Dim varA As Integer
-    Dim varC As Integer
+    Dim lngCounter As Integer
+    Dim lngGender As Integer
     Dim strMulti As String
 
     strTemp = Trim(Command)
@@ -17,7 +17,7 @@ Public Sub Main()
     strTemp = I(Command)
 
     strMulti = "1"
-    varA = 0
+    lngCounter = 0
 
     lngNamesToGen = 0
     ' Repeated so a dash followed by up to three spaces still joins its switch word.
@@ -49,24 +49,24 @@ Public Sub Main()
     ' Switches match by substring and the first match wins, so "-femalefirst" and "-malefirst"
     ' must be tested before "-female" and "-male". An unknown switch prints nothing.
     If InStr(strTemp, "-femalefirst") > 0 Then
-        For varA = 1 To lngNamesToGen
+        For lngCounter = 1 To lngNamesToGen
             Console.WriteLine(basNames.FemaleFirstName())
         Next
         Exit Sub
     End If
     If InStr(strTemp, "-malefirst") > 0 Then
-        For varA = 1 To lngNamesToGen
+        For lngCounter = 1 To lngNamesToGen
             Console.WriteLine(basNames.MaleFirstName())
         Next
         Exit Sub
     End If
     If InStr(strTemp, "-name") > 0 Then
-        varC = 0
+        lngGender = 0
 
-        For varA = 1 To lngNamesToGen
+        For lngCounter = 1 To lngNamesToGen
             ' This gives 0 or 1, so female and male names are about equally likely.
-            varC = Int(Rnd() * 2)
-            If varC = 1 Then
+            lngGender = Int(Rnd() * 2)
+            If lngGender = 1 Then
                 Console.WriteLine(basNames.FemaleFirstName() & " " & basNames.LastName())
             Else
                 Console.WriteLine(basNames.MaleFirstName() & " " & basNames.LastName())
@@ -77,21 +77,21 @@ Public Sub Main()
     End If
     If InStr(strTemp, "-female") > 0 Then
 
-        For varA = 1 To lngNamesToGen
+        For lngCounter = 1 To lngNamesToGen
             Console.WriteLine(basNames.FemaleFirstName() & " " & basNames.LastName())
         Next
         Exit Sub
     End If
     If InStr(strTemp, "-male") > 0 Then
 
-        For varA = 1 To lngNamesToGen
+        For lngCounter = 1 To lngNamesToGen
             Console.WriteLine(basNames.MaleFirstName() & " " & basNames.LastName())
         Next
         Exit Sub
     End If
     If InStr(strTemp, "-surname") > 0 Then
 
-        For varA = 1 To lngNamesToGen
+        For lngCounter = 1 To lngNamesToGen
             Console.WriteLine(basNames.LastName())
         Next
         Exit Sub
