@@ -7,6 +7,16 @@ Module TestSupport
     End Sub
 
     ''' <summary>
+    ''' Runs the tests. When they end, xunit starts a watchdog on the thread pool; Mono 6.8 can crash
+    ''' if it shuts down while that watchdog is still starting, so the program waits a moment first.
+    ''' </summary>
+    Function Main(ByVal args As String()) As Integer
+        Dim result = Xunit.Runner.InProc.SystemConsole.ConsoleRunner.Run(args).GetAwaiter().GetResult()
+        Threading.Thread.Sleep(500)
+        Return result
+    End Function
+
+    ''' <summary>
     ''' Runs a test body on a thread of its own, as the program runs its windows.
     ''' </summary>
     Sub OnUiThread(ByVal body As Action)
